@@ -13,7 +13,7 @@ Public Class FormTests
     End Function
 
     ' Picks the five bands, clicks Calculate, closes each message box it shows and returns their
-    ' captions and texts.
+    ' captions and texts (Mono's message box form keeps its text in msgbox_text).
     Private Shared Function Calculate(form As frm_Resistors, ParamArray bands As String()) As List(Of String)
         Dim combos = {form.combo_band1, form.combo_band2, form.combo_band3, form.combo_band4, form.combo_band5}
         For i = 0 To 4
