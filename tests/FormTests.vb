@@ -7,9 +7,13 @@ Public Class FormTests
         Return form
     End Function
 
-    Private Shared Function Ohms(label As Label) As Decimal
-        Assert.EndsWith(" Ohms", label.Text)
-        Return CDec(label.Text.Substring(0, label.Text.Length - 5))
+    ' The resistance, minimum and maximum labels, each checked for its " Ohms" unit, as numbers.
+    Private Shared Function Ohms(form As frm_Resistors) As Decimal()
+        Return {form.lbl_resistance, form.lbl_Min, form.lbl_max}.Select(
+            Function(label)
+                Assert.EndsWith(" Ohms", label.Text)
+                Return CDec(label.Text.Substring(0, label.Text.Length - 5))
+            End Function).ToArray()
     End Function
 
     ' Picks the five bands, clicks Calculate, closes each message box it shows and returns their
@@ -56,7 +60,7 @@ Public Class FormTests
     Public Sub Calculate_ShowsResistanceAndTolerance()
         Using form = ShownForm()
             Assert.Empty(Calculate(form, "Red", "Violet", "(None)", "Orange", "Gold"))
-            Assert.Equal({27000D, 25650D, 28350D}, {Ohms(form.lbl_resistance), Ohms(form.lbl_Min), Ohms(form.lbl_max)})
+            Assert.Equal({27000D, 25650D, 28350D}, Ohms(form))
         End Using
     End Sub
 
@@ -67,7 +71,7 @@ Public Class FormTests
     Public Sub Calculate_BandRules(band1 As String, band2 As String, band3 As String, band4 As String, band5 As String, resistance As String, min As String, max As String)
         Using form = ShownForm()
             Assert.Empty(Calculate(form, band1, band2, band3, band4, band5))
-            Assert.Equal({CDec(resistance), CDec(min), CDec(max)}, {Ohms(form.lbl_resistance), Ohms(form.lbl_Min), Ohms(form.lbl_max)})
+            Assert.Equal({CDec(resistance), CDec(min), CDec(max)}, Ohms(form))
         End Using
     End Sub
 
@@ -75,7 +79,7 @@ Public Class FormTests
     Public Sub Calculate_BandWithoutColourWarnsAndAddsZero()
         Using form = ShownForm()
             Assert.Equal({"Processing Error: Please select a colour for the 1st box."}, Calculate(form, "(None)", "Red", "(None)", "Brown", "Gold"))
-            Assert.Equal({20D, 19D, 21D}, {Ohms(form.lbl_resistance), Ohms(form.lbl_Min), Ohms(form.lbl_max)})
+            Assert.Equal({20D, 19D, 21D}, Ohms(form))
         End Using
     End Sub
 
